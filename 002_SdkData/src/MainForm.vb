@@ -54,6 +54,7 @@ Partial Friend Class MainForm
     End Sub
 
     Private Sub MainForm_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Closed
+        Main_Program.OnExit()
     End Sub
 
     '*** Menu Event Handlers

@@ -310,12 +310,12 @@ L0:
 
                 If isOk = True Then
                     tbox.Enabled = True
-                    ' &H80000005 is the OLE system window colour and &H8000000F the button-face
-                    ' colour, so disabled boxes appear greyed.
-                    tbox.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+                    ' Window colour, and button-face colour for disabled boxes, so they appear
+                    ' greyed.
+                    tbox.BackColor = System.Drawing.SystemColors.Window
                 Else
                     tbox.Enabled = False
-                    tbox.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                    tbox.BackColor = System.Drawing.SystemColors.Control
                 End If
             End If
         Next i
@@ -338,10 +338,10 @@ L0:
                         tbox = frmMain.SSTab1.TabPages.Item(i).Controls.Item(j)
                         If isOk = True Then
                             tbox.Enabled = True
-                            tbox.BackColor = System.Drawing.ColorTranslator.FromOle(&H80000005)
+                            tbox.BackColor = System.Drawing.SystemColors.Window
                         Else
                             tbox.Enabled = False
-                            tbox.BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                            tbox.BackColor = System.Drawing.SystemColors.Control
                         End If
                     End If
                 Next j

@@ -90,7 +90,6 @@ Friend Class frmGetPassword
             password = txtPassword.Text
         End If
 
-        Me.Close()
         Run = Not Canceled
     End Function
 
