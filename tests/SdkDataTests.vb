@@ -186,23 +186,39 @@ Public Class SdkDataTests
     End Sub
 
     <Fact>
-    Public Sub PasswordDialogAsksAgainUntilThePasswordIsRight()
+    Public Sub PasswordDialogAsksAgainUntilThePasswordIsRightOrCancelled()
         Dim file As String = CardFile("secret", "Ann")
         Dim dialog As frmGetPassword = frmGetPassword.DefInstance
-        Dim answers As New Queue(Of String)({"guess", "secret"})
+        ' Each prompt, once it shows, gets the next answer; Nothing presses Cancel. The answer is
+        ' posted, so that the prompt's own modal loop takes it as it would a click.
+        Dim answers As New Queue(Of String)({Nothing, "guess", "secret"})
         Dim okWhenEmpty As New List(Of Boolean)
         Dim answer As EventHandler = Sub()
-                                         okWhenEmpty.Add(dialog.cmdOK.Enabled)
-                                         dialog.txtPassword.Text = answers.Dequeue()
-                                         Assert.True(dialog.cmdOK.Enabled)
-                                         dialog.cmdOK.PerformClick()
+                                         If Not dialog.Visible Then Return
+                                         Dim password As String = answers.Dequeue()
+                                         dialog.BeginInvoke(Sub()
+                                                                okWhenEmpty.Add(dialog.cmdOK.Enabled)
+                                                                If password Is Nothing Then
+                                                                    dialog.cmdCancel.PerformClick()
+                                                                Else
+                                                                    dialog.txtPassword.Text = password
+                                                                    ' Were OK to stay off, Cancel ends the prompt, not a hang.
+                                                                    If dialog.cmdOK.Enabled Then dialog.cmdOK.PerformClick() Else dialog.cmdCancel.PerformClick()
+                                                                End If
+                                                            End Sub)
                                      End Sub
-        AddHandler dialog.Shown, answer
-        Main_Program.OpenDatabase(file, "", dialog)
-        RemoveHandler dialog.Shown, answer
+        AddHandler dialog.VisibleChanged, answer
+        Try
+            Assert.False(Main_Program.OpenDatabase(file, "", dialog))
+            Assert.True(Main_Program.frmMain.Enabled)
+            Assert.True(Main_Program.OpenDatabase(file, "", dialog))
+        Finally
+            RemoveHandler dialog.VisibleChanged, answer
+        End Try
 
-        Assert.Equal({False, False}, okWhenEmpty)
+        Assert.Equal({False, False, False}, okWhenEmpty)
         Assert.Equal("Enter the password for " & IO.Path.ChangeExtension(file, Nothing), dialog.lblEnterPassword.Text)
+        Assert.True(Main_Program.frmMain.Enabled)
         Assert.NotEqual(0, Main_Program.hRTKDB)
     End Sub
 

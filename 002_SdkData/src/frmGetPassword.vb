@@ -59,12 +59,12 @@ Friend Class frmGetPassword
 
     Private Sub cmdOK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOK.Click
         Canceled = False
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
         Canceled = True
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Public Overrides Function Run(ByRef filename As String, ByRef password As String) As Boolean
@@ -81,8 +81,8 @@ Friend Class frmGetPassword
 
         lblEnterPassword.Text = "Enter the password for " & basename
 
-        ' Both buttons only hide the form, which ends the modal loop but keeps txtPassword
-        ' readable below.
+        ' Both buttons set DialogResult, which ends the modal loop but keeps the form and
+        ' txtPassword readable below.
         Me.ShowDialog()
 
         ' On Cancel the caller's password is left unchanged.
