@@ -189,9 +189,10 @@ Public Class SdkDataTests
     Public Sub PasswordDialogAsksAgainUntilThePasswordIsRightOrCancelled()
         Dim file As String = CardFile("secret", "Ann")
         Dim dialog As frmGetPassword = frmGetPassword.DefInstance
-        ' Each prompt, once it shows, gets the next answer; Nothing presses Cancel. The answer is
-        ' posted, so that the prompt's own modal loop takes it as it would a click.
-        Dim answers As New Queue(Of String)({Nothing, "guess", "secret"})
+        ' Each prompt, once it shows, gets the next answer; Nothing presses Cancel, and the third
+        ' is typed, then shut by the close box. The answer is posted, so that the prompt's own
+        ' modal loop takes it as it would a click.
+        Dim answers As New Queue(Of String)({Nothing, "guess", "secret", "secret"})
         Dim okWhenEmpty As New List(Of Boolean)
         Dim answer As EventHandler = Sub()
                                          If Not dialog.Visible Then Return
@@ -202,8 +203,14 @@ Public Class SdkDataTests
                                                                     dialog.cmdCancel.PerformClick()
                                                                 Else
                                                                     dialog.txtPassword.Text = password
-                                                                    ' Were OK to stay off, Cancel ends the prompt, not a hang.
-                                                                    If dialog.cmdOK.Enabled Then dialog.cmdOK.PerformClick() Else dialog.cmdCancel.PerformClick()
+                                                                    If okWhenEmpty.Count = 3 Then
+                                                                        dialog.Close()
+                                                                    ElseIf dialog.cmdOK.Enabled Then
+                                                                        dialog.cmdOK.PerformClick()
+                                                                    Else
+                                                                        ' Were OK to stay off, Cancel ends the prompt, not a hang.
+                                                                        dialog.cmdCancel.PerformClick()
+                                                                    End If
                                                                 End If
                                                             End Sub)
                                      End Sub
@@ -211,12 +218,13 @@ Public Class SdkDataTests
         Try
             Assert.False(Main_Program.OpenDatabase(file, "", dialog))
             Assert.True(Main_Program.frmMain.Enabled)
+            Assert.False(Main_Program.OpenDatabase(file, "", dialog))
             Assert.True(Main_Program.OpenDatabase(file, "", dialog))
         Finally
             RemoveHandler dialog.VisibleChanged, answer
         End Try
 
-        Assert.Equal({False, False, False}, okWhenEmpty)
+        Assert.Equal({False, False, False, False}, okWhenEmpty)
         Assert.Equal("Enter the password for " & IO.Path.ChangeExtension(file, Nothing), dialog.lblEnterPassword.Text)
         Assert.True(Main_Program.frmMain.Enabled)
         Assert.NotEqual(0, Main_Program.hRTKDB)

@@ -29,7 +29,7 @@ Partial Module Main_Program
     '                 ---------------------------------
     '                 IV. Exit.
     Public Sub OnNewFile()
-        ' Any runtime error jumps to L0 and ends the routine without a message.
+        ' Any runtime error jumps to L0, which reports it.
         On Error GoTo L0
 
         ' Pending edits are handled before the dialog opens; cancelling afterwards leaves the
@@ -67,6 +67,11 @@ Partial Module Main_Program
         ' card.
         InitDisplay()
 L0:
+        ' After an error the old database may be closed, so the display is refreshed too.
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+            InitDisplay()
+        End If
     End Sub
 
     Public Sub OnOpenFile()
@@ -106,6 +111,11 @@ L0:
         End If
         InitDisplay()
 L0:
+        ' An error is reported; if it left no database open, the display is refreshed to show so.
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+            If hRTKDB = 0 Then InitDisplay()
+        End If
     End Sub
 
     Public Sub OnGotoFirst()
@@ -397,9 +407,12 @@ L0:
     Public Sub ClearFields()
         Dim i As Short
 
-        ' Only text boxes placed directly on the form are cleared here.
+        ' The text boxes placed directly on the form, then every card field, the tabs' included.
         For i = 0 To frmMain.Controls.Count - 1
             If TypeOf frmMain.Controls.Item(i) Is TextBox Then frmMain.Controls.Item(i).Text = ""
+        Next i
+        For i = 0 To frmMain.txtField.Count - 1
+            frmMain.txtField(i).Text = ""
         Next i
         frmMain.imageCard.Image = Nothing
     End Sub

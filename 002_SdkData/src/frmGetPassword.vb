@@ -82,7 +82,8 @@ Friend Class frmGetPassword
         lblEnterPassword.Text = "Enter the password for " & basename
 
         ' Both buttons set DialogResult, which ends the modal loop but keeps the form and
-        ' txtPassword readable below.
+        ' txtPassword readable below. Only OK clears Canceled, so the close box cancels too.
+        Canceled = True
         Me.ShowDialog()
 
         ' On Cancel the caller's password is left unchanged.
@@ -140,13 +141,12 @@ Friend Class frmGetPassword
 
                 extension = leftover
                 basename = Strings.Left(basename, Len(basename) - 1)
+                ' The dot is added back here, so the extension above becomes ".gz".
+                extension = "." & extension
             Else
                 basename = leftover
             End If
-
-            ' The dot is added back here, so the extension above becomes ".gz".
-            extension = "." & extension
+            SplitPath = True
         End If
-        SplitPath = True
     End Function
 End Class
