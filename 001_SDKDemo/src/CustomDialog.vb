@@ -52,18 +52,18 @@ Friend Class CustomDialog
 	'Initialize the scanner list box
 	Private Sub LoadScannerCaps()
 		
-		cmbScanners.Items.Insert(0, CStr("CardScan 800c"))
+		cmbScanners.Items.Insert(0, "CardScan 800c")
 		' Item data is the capability bitmask, e.g. colour plus info gives &H1 Or &H8 = 9.
 		VB6.SetItemData(cmbScanners, 0, SCANNER_CAP_COLOR Or SCANNER_CAP_INFO)
-		cmbScanners.Items.Insert(1, CStr("CardScan 700c"))
+		cmbScanners.Items.Insert(1, "CardScan 700c")
 		VB6.SetItemData(cmbScanners, 1, SCANNER_CAP_COLOR Or SCANNER_CAP_INFO)
-		cmbScanners.Items.Insert(2, CStr("CardScan 60"))
+		cmbScanners.Items.Insert(2, "CardScan 60")
 		VB6.SetItemData(cmbScanners, 2, 0)
-		cmbScanners.Items.Insert(3, CStr("CardScan 600cx"))
+		cmbScanners.Items.Insert(3, "CardScan 600cx")
 		VB6.SetItemData(cmbScanners, 3, SCANNER_CAP_COLOR Or SCANNER_CAP_INFO)
-		cmbScanners.Items.Insert(4, CStr("CardScan 600c"))
+		cmbScanners.Items.Insert(4, "CardScan 600c")
 		VB6.SetItemData(cmbScanners, 4, SCANNER_CAP_COLOR Or SCANNER_CAP_INFO)
-		cmbScanners.Items.Insert(5, CStr("CardScan 500"))
+		cmbScanners.Items.Insert(5, "CardScan 500")
 		VB6.SetItemData(cmbScanners, 5, SCANNER_CAP_INFO)
 
 	End Sub
@@ -243,7 +243,7 @@ Friend Class CustomDialog
 		ScannerName = GetScannerParam("Model")
 		' Only an exact name match selects a model; with no match SelectedIndex stays -1 and
 		' InitSettings returns at once.
-		For i = 0 To CShort(cmbScanners.Items.Count - 1)
+		For i = 0 To cmbScanners.Items.Count - 1
 			If VB6.GetItemString(cmbScanners, i) = ScannerName Then
 				cmbScanners.SelectedIndex = i
 				Exit For
