@@ -87,7 +87,6 @@ Friend Class CustomDialog
 	
 	'Init scanner settings
 	Private Sub InitSettings()
-	Dim vRet As Long
 	Dim ColorMode As String
 	Dim caps As Short
 	
@@ -95,7 +94,7 @@ Friend Class CustomDialog
 		cmdOK.Enabled = True
 		
 		'Name of scanner
-		vRet = SetScannerParam("Model", cmbScanners.Text)
+		SetScannerParam("Model", cmbScanners.Text)
 		
 		'Color settings
 		caps = VB6.GetItemData(cmbScanners, cmbScanners.SelectedIndex)

@@ -146,7 +146,6 @@ Partial Friend Class MainForm
     End Sub
 
     Private Sub txtField_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtField.TextChanged
-        Dim Index As Short = txtField.GetIndex(eventSender)
         '*** If adding data set change handler will handle it
         If Not Main_Program.flgInhibitChange Then
             ' The menu item and button are enabled together so they stay in step; both start

@@ -57,13 +57,6 @@ Namespace VB6
             AddHandler box.TextChanged, AddressOf OnTextChanged
         End Sub
 
-        Public Function GetIndex(ByVal box As TextBox) As Short
-            For Each pair As KeyValuePair(Of Short, TextBox) In boxes
-                If pair.Value Is box Then Return pair.Key
-            Next
-            Return -1
-        End Function
-
         Public ReadOnly Property Count() As Integer
             Get
                 Return boxes.Count
