@@ -47,10 +47,10 @@ Friend Class AboutDialog
         Dim major As Integer
         Dim minor As Integer
         Dim apiStatus As Integer
-        ' Only a status of 1 counts as success; any other value shows "<not available>". Major 8
+        ' Only CRTK_OK counts as success; any other value shows "<not available>". Major 8
         ' and minor 1 display as "API Version 8.1".
         apiStatus = CRTK_GetVersion(major, minor)
-        If apiStatus = 1 Then
+        If apiStatus = CRTK_OK Then
             Me.lblAPIVersion.Text = "API Version " & major & "." & minor
         Else
             Me.lblAPIVersion.Text = "<not available>"

@@ -265,8 +265,7 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' Each text box's Tag names the card field it shows. The function always returns True (1
-    ''' converts to True).
+    ''' Each text box's Tag names the card field it shows. The function always returns True.
     ''' </summary>
     Public Function GetCardData(ByRef cardID As Integer) As Boolean
         Dim i As Short
@@ -278,7 +277,7 @@ L0:
                 .txtField(i).Text = GetValue(cardID, .txtField(i).Tag)
             Next i
         End With
-        Return 1
+        Return True
     End Function
 
     ''' <summary>
@@ -295,7 +294,7 @@ L0:
                 PutValue(cardID, .txtField(i).Tag, .txtField(i).Text)
             Next i
         End With
-        Return 1
+        Return True
     End Function
 
     Public Sub EnableFields()
